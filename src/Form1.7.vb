@@ -75,10 +75,10 @@ Partial Public Class Form1
 
     Private Sub RichText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim iRich As Integer = TabControl1.SelectedIndex
-        ' Writes "1" into column 1 of the ListView1 row whose index matches the selected tab. The
-        ' row for that tab must exist or this throws.
+        ' Writes "1" into column 1 of the ListView1 row whose index matches the selected tab, once
+        ' that row exists: DocOpen adds it only after the text has loaded.
         For b As Integer = 0 To ListView1.Items.Count - 1
-            ListView1.Items.Item(iRich).SubItems(1).Text = "1"
+            If b = iRich Then ListView1.Items.Item(iRich).SubItems(1).Text = "1"
         Next
     End Sub
 

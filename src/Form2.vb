@@ -381,7 +381,8 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' The number of ReplaceAll calls is fixed by this first scan.
+    ''' The number of ReplaceAll calls is fixed by this first scan. CountBox1 is cleared first, so each
+    ''' call replaces the first match left, whatever Find next had moved it to.
     ''' </summary>
     Private Sub ReplaceButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReplaceButton2.Click
         Try
@@ -393,6 +394,7 @@ Public Class Form2
                                    Else rEx2 = New Regex(FindBox1.Text, RegexOptions.IgnoreCase)
             mT2 = rEx2.Matches(sText2.Text)
             If mT2.Count >= 1 Then
+                CountBox1.Text = ""
                 For cv As Integer = 0 To (mT2.Count - 1)
                     Call ReplaceAll()
                 Next
