@@ -7,12 +7,13 @@ Public Class StartAndSettingsTests
     Sub Start_OutsideTheTrialDates_EndsAtOnceAndMakesNoSettingsFolder()
         Dim freshHome As String = Path.Combine(Ui.Home, "start-home")
         Directory.CreateDirectory(freshHome)
-        Dim run As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TextZilla.exe") & """") With {.UseShellExecute = False}
+        Dim run As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TextZilla.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         run.EnvironmentVariables("HOME") = freshHome
         run.EnvironmentVariables.Remove("XDG_CONFIG_HOME")
         run.EnvironmentVariables("MONO_IOMAP") = "all"
         Using program As Process = Process.Start(run)
             Assert.True(program.WaitForExit(60000), "TextZilla kept running outside its trial dates")
+            program.StandardError.ReadToEnd()
         End Using
         Assert.Empty(Directory.GetFileSystemEntries(freshHome, "BelteZo", SearchOption.AllDirectories))
     End Sub
