@@ -338,6 +338,7 @@ Partial Public Class Form1
                     Dim y As Integer = CInt(x)
                     If y >= 1 Then
                         tSize1 = CInt(x)
+                        TSizeBox1.Text = x
                         Dim fnt As String
                         If FontToolStripCombo1.Text = "" Then
                             fnt = "Microsoft Sans Serif"

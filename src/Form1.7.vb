@@ -11,6 +11,7 @@ Partial Public Class Form1
             TColorStripLabel1.ForeColor = rich.SelectionColor()
             FontToolStripCombo1.Text = rich.SelectionFont.Name
             TSizeToolStripCombo1.Text = rich.SelectionFont.Size
+            TSizeBox1.Text = TSizeToolStripCombo1.Text
             If rich.SelectionFont.Bold = True Then
                 BoldStripButton1.Image = My.Resources.text_bold_16b
             Else

@@ -163,6 +163,10 @@ Public Class FormatTests
                    f.BoldStripButton1.PerformClick()
                    f.ItalicStripButton1.PerformClick()
                    Assert.Equal(FontStyle.Bold Or FontStyle.Italic, box.SelectionFont.Style)
+                   box.SelectionFont = New Font(box.SelectionFont.FontFamily, 20)
+                   Fire(f, "RichText_SelectionChanged")
+                   f.UnderStripButton1.PerformClick()
+                   Assert.Equal({"20", "Underline"}, {CStr(box.SelectionFont.Size), box.SelectionFont.Style.ToString()})
                End Sub)
     End Sub
 
@@ -181,6 +185,8 @@ Public Class FormatTests
                    f.TSizeToolStripCombo1.Text = "30"
                    Fire(f, "TSizeToolStripCombo1_KeyDown", f.TSizeToolStripCombo1, New KeyEventArgs(Keys.Enter))
                    Assert.Equal(30.0F, box.SelectionFont.Size)
+                   f.BoldStripButton1.PerformClick()
+                   Assert.Equal({"30", "Bold"}, {CStr(box.SelectionFont.Size), box.SelectionFont.Style.ToString()})
                    f.FontToolStripCombo1.Text = box.Font.Name
                    Fire(f, "FontToolStripCombo1_KeyDown", f.FontToolStripCombo1, New KeyEventArgs(Keys.Enter))
                    Assert.Equal(box.Font.Name, box.SelectionFont.Name)
