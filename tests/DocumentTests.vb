@@ -104,8 +104,7 @@ Public Class DocumentTests
                    Dim box As RichTextBox = f.TabControl1.SelectedTab.Controls(0)
                    box.Text = "after"
                    Fire(f, "RichText_TextChanged")
-                   f.SaveToolStripMenuItem.Enabled = True
-                   f.SaveToolStripMenuItem.PerformClick()
+                   Click(f.SaveToolStripMenuItem)
                    Assert.Equal("after", File.ReadAllText(txt))
                    Assert.Equal({"0", txt}, Row(f, 0))
                    Assert.Equal(Color.SkyBlue, f.ToolStripStatusLabel1.ForeColor)
@@ -114,8 +113,7 @@ Public Class DocumentTests
                    Ui.AnswerFile(rtf)
                    f.OpenToolStripMenuItem1.PerformClick()
                    Fire(f, "RichText_TextChanged")
-                   f.SaveToolStripButton.Enabled = True
-                   f.SaveToolStripButton.PerformClick()
+                   Click(f.SaveToolStripButton)
                    Assert.StartsWith("{\rtf", File.ReadAllText(rtf))
                End Sub)
     End Sub

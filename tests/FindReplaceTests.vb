@@ -2,8 +2,7 @@ Public Class FindReplaceTests
 
     Private Shared Function OpenFind(f As Form1, text As String) As RichTextBox
         Dim box As RichTextBox = Ui.NewDoc(f, text)
-        f.FindToolStripMenuItem.Enabled = True
-        f.FindToolStripMenuItem.PerformClick()
+        Click(f.FindToolStripMenuItem)
         Assert.Equal("1", f.Form2Box1.Text)
         Return box
     End Function
@@ -68,26 +67,20 @@ Public Class FindReplaceTests
                    Form2.ReplaceBox1.Text = "x"
                    Form2.FindBox1.Focus()
                    Application.DoEvents()
-                   Form2.UndoToolStripMenuItem.Enabled = True
-                   Form2.UndoToolStripMenuItem.PerformClick()
+                   Click(Form2.UndoToolStripMenuItem)
                    Assert.Equal("a", Form2.FindBox1.Text)
-                   Form2.RedoToolStripMenuItem.Enabled = True
-                   Form2.RedoToolStripMenuItem.PerformClick()
+                   Click(Form2.RedoToolStripMenuItem)
                    Assert.Equal("ab", Form2.FindBox1.Text)
                    Form2.ReplaceBox1.Focus()
                    Application.DoEvents()
-                   Form2.UndoToolStripMenuItem1.Enabled = True
-                   Form2.UndoToolStripMenuItem1.PerformClick()
+                   Click(Form2.UndoToolStripMenuItem1)
                    Assert.Equal("", Form2.ReplaceBox1.Text)
                    Form2.ActiveControl = Form2.FindBox1
-                   Form2.SelectAllToolStripMenuItem.Enabled = True
-                   Form2.SelectAllToolStripMenuItem.PerformClick()
-                   Form2.CutToolStripMenuItem.Enabled = True
-                   Form2.CutToolStripMenuItem.PerformClick()
+                   Click(Form2.SelectAllToolStripMenuItem)
+                   Click(Form2.CutToolStripMenuItem)
                    Assert.Equal("", Form2.FindBox1.Text)
                    Form2.ActiveControl = Form2.ReplaceBox1
-                   Form2.PasteToolStripMenuItem1.Enabled = True
-                   Form2.PasteToolStripMenuItem1.PerformClick()
+                   Click(Form2.PasteToolStripMenuItem1)
                    Assert.Equal("ab", Form2.ReplaceBox1.Text)
                End Sub)
     End Sub
@@ -100,11 +93,9 @@ Public Class FindReplaceTests
                    Form2.Location = New Point(70, 90)
                    Form2.Close()
                    Assert.Equal({"0", "70", "90"}, {f.Form2Box1.Text, f.Form2LBox1.Text, f.Form2TBox1.Text})
-                   f.FindStripButton1.Enabled = True
-                   f.FindStripButton1.PerformClick()
+                   Click(f.FindStripButton1)
                    Assert.Equal(New Point(70, 90), Form2.Location)
-                   f.WindowFindToolStripMenuItem.Enabled = True
-                   f.WindowFindToolStripMenuItem.PerformClick()
+                   Click(f.WindowFindToolStripMenuItem)
                    Assert.True(Form2.Visible)
                End Sub)
     End Sub

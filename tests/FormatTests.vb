@@ -4,11 +4,6 @@ Public Class FormatTests
         Return New Drawing.Text.InstalledFontCollection().Families.First(Function(x) x.Name <> box.Font.Name AndAlso x.IsStyleAvailable(FontStyle.Bold)).Name
     End Function
 
-    Private Shared Sub Click(item As ToolStripItem)
-        item.Enabled = True
-        item.PerformClick()
-    End Sub
-
     <Fact>
     Sub Edit_CommandsActOnTheFocusedBoxWithPolledEnabling()
         Ui.Run(Sub()

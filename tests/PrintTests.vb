@@ -6,11 +6,6 @@ Public Class PrintTests
 
     Private Shared ReadOnly Words As String = String.Join(" ", Enumerable.Repeat("alpha beta gamma delta", 600))
 
-    Private Shared Sub Click(item As ToolStripItem)
-        item.Enabled = True
-        item.PerformClick()
-    End Sub
-
     <Fact>
     Sub PageSetup_TheChoiceIsKeptForPreviewAndPrint()
         Ui.Run(Sub()
@@ -45,8 +40,7 @@ Public Class PrintTests
                                   End While
                                   preview.Close()
                               End Sub)
-                   f.PrintPrvStripButton1.Enabled = True
-                   f.PrintPrvStripButton1.PerformClick()
+                   Click(f.PrintPrvStripButton1)
                    Assert.Empty(Ui.Messages)
                    Assert.True(pages.Count >= 2, "pages: " & pages.Count)
                    Assert.Equal(Words, pages(0))
@@ -65,8 +59,7 @@ Public Class PrintTests
                    Dim sent As DateTime = DateTime.Now.AddSeconds(-1)
                    Ui.NewDoc(f, "Printed by TextZilla " & Words)
                    Ui.Answer(DialogResult.OK)
-                   f.PrintToolStripButton.Enabled = True
-                   f.PrintToolStripButton.PerformClick()
+                   Click(f.PrintToolStripButton)
                    Assert.Empty(Ui.Messages)
                    Dim printed As String = Nothing
                    Dim waited As Stopwatch = Stopwatch.StartNew()

@@ -6,11 +6,6 @@ Public Class SpecialTests
         Return f.SpecialCombo1.Items(f.SpecialCombo1.Items.Count - 1)
     End Function
 
-    Private Shared Sub Click(item As ToolStripItem)
-        item.Enabled = True
-        item.PerformClick()
-    End Sub
-
     <Fact>
     Sub DateAndTime_GoIntoTheSpecialBoxInTheChosenLanguage()
         Ui.Run(Sub()

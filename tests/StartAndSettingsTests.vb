@@ -46,8 +46,7 @@ Public Class StartAndSettingsTests
                    Dim box As RichTextBox = Ui.NewDoc(f, "red")
                    box.SelectAll()
                    box.SelectionColor = Color.Red
-                   f.GetColor1ToolStripMenuItem.Enabled = True
-                   f.GetColor1ToolStripMenuItem.PerformClick()
+                   Click(f.GetColor1ToolStripMenuItem)
                    Assert.Equal("FF0000", f.SpecialCombo1.Text)
                End Sub)
     End Sub

@@ -103,6 +103,12 @@ Module Ui
         Return box
     End Function
 
+    ''' <summary>Clicks a menu item or button that the polling timers, which do not tick here, left disabled.</summary>
+    Sub Click(item As ToolStripItem)
+        item.Enabled = True
+        item.PerformClick()
+    End Sub
+
     ''' <summary>A file in this run's folder holding the text.</summary>
     Function TempFile(name As String, Optional text As String = Nothing) As String
         Dim file As String = Path.Combine(Home, name)

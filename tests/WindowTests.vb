@@ -2,11 +2,6 @@ Imports System.Xml
 
 Public Class WindowTests
 
-    Private Shared Sub Click(item As ToolStripItem)
-        item.Enabled = True
-        item.PerformClick()
-    End Sub
-
     Private Shared Function OpenTextWindow(f As Form1, text As String) As TextBox
         Ui.NewDoc(f, text)
         Click(f.MakePlainTextToolStripMenuItem)
