@@ -23,6 +23,9 @@ Partial Public Class Form1
 
     Dim Start1 As Boolean = False
     Dim Start2 As Boolean = False
+    ' True while RichText_SelectionChanged shows the selection's font in the pickers, so their
+    ' SelectedIndexChanged handlers apply no font then.
+    Dim Showing1 As Boolean = False
 
     Public Sub New()
         InitializeComponent()

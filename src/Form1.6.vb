@@ -285,7 +285,7 @@ Partial Public Class Form1
                 Dim myTxt As RichTextBox = CType(TabControl1.SelectedTab.Controls(0), RichTextBox)
                 ' The new font is built without a style, so any bold or italic on the selection
                 ' becomes Regular.
-                myTxt.SelectionFont = New Font(fnt, tSize1)
+                If Not Showing1 Then myTxt.SelectionFont = New Font(fnt, tSize1)
             End If
         End If
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class Form1
                 Dim myTxt As RichTextBox = CType(TabControl1.SelectedTab.Controls(0), RichTextBox)
                 ' The new font is built without a style, so bold, italic, underline and strikeout
                 ' on the selection are replaced by Regular.
-                myTxt.SelectionFont = New Font(fnt, tSize1)
+                If Not Showing1 Then myTxt.SelectionFont = New Font(fnt, tSize1)
             End If
         End If
     End Sub

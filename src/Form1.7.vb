@@ -9,6 +9,7 @@ Partial Public Class Form1
         Try
             Dim rich As RichTextBox = CType(TabControl1.SelectedTab.Controls(0), RichTextBox)
             TColorStripLabel1.ForeColor = rich.SelectionColor()
+            Showing1 = True
             FontToolStripCombo1.Text = rich.SelectionFont.Name
             TSizeToolStripCombo1.Text = rich.SelectionFont.Size
             TSizeBox1.Text = TSizeToolStripCombo1.Text
@@ -53,6 +54,7 @@ Partial Public Class Form1
             End Select
         Catch ex As Exception
         End Try
+        Showing1 = False
         ' Kept in its own Try so the line indicator still updates when the toolbar block above has
         ' thrown.
         Try

@@ -235,6 +235,8 @@ Public Class Form3
                     ' an undo entry.
                     TextBox1.Text = oSR1.ReadToEnd
                     oSR1.Close()
+                    ' Save writes back to the opened file, as after Save As.
+                    ListView3.Items(0).SubItems(2).Text = newFilePath
                 End If
             Catch ex2 As FileNotFoundException
                 MsgBox(Form1.AppTitle & " cannot locate the selected file.")

@@ -36,6 +36,11 @@ Public Class Preferences1
             xmlDoc.SelectSingleNode("Data/set011").InnerText = LanguageCombo1.SelectedIndex
             xmlDoc.Save(Form1.settingsxml0)
             B02_Read.ReadSettings()
+            ' The Special menu's check mark follows the saved language, as Form1_Load sets it.
+            Form1.DateLanguage0ToolStripMenuItem.Checked = (B02_Read.set011 = "0")
+            Form1.DateLanguage1ToolStripMenuItem.Checked = (B02_Read.set011 = "1")
+            Form1.DateLanguage2ToolStripMenuItem.Checked = (B02_Read.set011 = "2")
+            Form1.DateLanguage3ToolStripMenuItem.Checked = (B02_Read.set011 = "3")
         Catch ex As Exception
             MsgBox("An error has occurred reading application's file")
         End Try

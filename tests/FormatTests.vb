@@ -205,6 +205,30 @@ Public Class FormatTests
     End Sub
 
     <Fact>
+    Sub SelectionFeedback_ShowingTheSelectionsFontInTheFilledPickersKeepsItsStyle()
+        Ui.Run(Sub()
+                   Dim f As Form1 = Ui.Start()
+                   Dim box As RichTextBox = Ui.NewDoc(f, "alpha beta")
+                   f.FontToolStripCombo1.Items.Add("- Font -")
+                   For Each family As FontFamily In New Drawing.Text.InstalledFontCollection().Families
+                       f.FontToolStripCombo1.Items.Add(family.Name)
+                   Next
+                   f.TSizeToolStripCombo1.Items.AddRange({"- Text size -", "8", "10", "12", "20"})
+                   box.Select(0, 5)
+                   Fire(f, "RichText_SelectionChanged")
+                   f.FontToolStripCombo1.SelectedItem = OtherFamily(box)
+                   f.TSizeToolStripCombo1.SelectedItem = "20"
+                   f.BoldStripButton1.PerformClick()
+                   box.Select(6, 4)
+                   Fire(f, "RichText_SelectionChanged")
+                   f.TSizeToolStripCombo1.SelectedItem = "12"
+                   box.Select(0, 5)
+                   Fire(f, "RichText_SelectionChanged")
+                   Assert.Equal({OtherFamily(box), "20", "Bold"}, {box.SelectionFont.Name, CStr(box.SelectionFont.Size), box.SelectionFont.Style.ToString()})
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub ModifyFontStyle_SetsPlainBoldItalicOrUnderlineWithThePickedFontAndSize()
         Ui.Run(Sub()
                    Dim f As Form1 = Ui.Start()

@@ -41,6 +41,11 @@ Public Class WindowTests
                    box.Text = "changed"
                    Click(Form3.SaveToolStripMenuItem)
                    Assert.Equal("changed", File.ReadAllText(saved))
+                   Ui.AnswerFile(txt)
+                   Click(Form3.OpenToolStripMenuItem1)
+                   box.Text &= ", edited"
+                   Click(Form3.SaveToolStripMenuItem)
+                   Assert.Equal({"from a file, edited", "changed"}, {File.ReadAllText(txt), File.ReadAllText(saved)})
                    Dim rtf As String = Ui.TempFile("window.rtf", "{\rtf1 kept}")
                    Form3.ListView3.Items(0).SubItems(2).Text = rtf
                    box.Text = "not here"
@@ -103,9 +108,11 @@ Public Class WindowTests
                    Assert.Equal("1", f.FormPBox1.Text)
                    Assert.True(Preferences1.HtmlCheckBox1.Checked)
                    Assert.Equal(0, Preferences1.LanguageCombo1.SelectedIndex)
+                   Click(f.DateLanguage0ToolStripMenuItem)
                    Preferences1.HtmlCheckBox1.Checked = False
                    Preferences1.LanguageCombo1.SelectedIndex = 2
                    Preferences1.SaveButton1.PerformClick()
+                   Assert.Equal({False, False, True, False}, f.DateLanguageStripMenuItem1.DropDownItems.Cast(Of ToolStripMenuItem)().Select(Function(item) item.Checked).ToArray())
                    Preferences1.WebCheckBox1.Checked = True
                    Preferences1.Location = New Point(40, 30)
                    Preferences1.Close()
