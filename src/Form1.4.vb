@@ -55,10 +55,6 @@ Partial Public Class Form1
         For Each family As FontFamily In fontfamilies
             FontToolStripCombo1.Items.Add(family.Name)
         Next
-        FontToolStripCombo1.Items.Add("- Font -")
-        For Each family As FontFamily In fontfamilies
-            FontToolStripCombo1.Items.Add(family.Name)
-        Next
         FontToolStripCombo1.SelectedIndex = 0
         TSizeToolStripCombo1.Items.Add("- Text size -")
         TSizeToolStripCombo1.Items.Add("8")
@@ -218,6 +214,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub QuitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        ' End skips FormClosing, so its changed-tab question is asked here first; No keeps the
+        ' window.
+        Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        Form1_FormClosing(Me, closing)
+        If closing.Cancel Then Exit Sub
         ' The fade-out runs in 101 steps from 100 to 0. Sleep(0) only yields the thread.
         TimerO.Enabled = False
         For o = 100 To 0 Step -1
@@ -320,9 +321,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutMyAppToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMyAppToolStripMenuItem.Click
-        Startup1.ShowDialog()
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + ((Me.Width - Startup1.Width) / 2)
+        Startup1.ShowDialog()
     End Sub
 
     Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
@@ -464,7 +465,7 @@ Partial Public Class Form1
         If TypeOf Me.ActiveControl Is TextBox Then
             With Me.ActiveControl
                 Dim fixedbox As TextBox = Me.ActiveControl
-                If fixedbox.SelectionLength > 1 Then
+                If fixedbox.SelectionLength >= 1 Then
                     CutToolStripMenuItem.Enabled = True
                     CopyToolStripMenuItem.Enabled = True
                     CutToolStripMenuItem1.Enabled = True
@@ -502,7 +503,7 @@ Partial Public Class Form1
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
             With Me.ActiveControl
                 Dim rtb As RichTextBox = Me.ActiveControl
-                If rtb.SelectionLength > 1 Then
+                If rtb.SelectionLength >= 1 Then
                     CutToolStripMenuItem.Enabled = True
                     CopyToolStripMenuItem.Enabled = True
                     CutToolStripMenuItem1.Enabled = True

@@ -131,6 +131,12 @@ Partial Public Class Form1
                 PrintToolStripButton.Enabled = False
                 PrintPrvStripButton1.Enabled = False
             End If
+        Else
+            PageSetupToolStripMenuItem.Enabled = False
+            PrintPreviewToolStripMenuItem.Enabled = False
+            PrintToolStripMenuItem.Enabled = False
+            PrintToolStripButton.Enabled = False
+            PrintPrvStripButton1.Enabled = False
         End If
         'STYLES
         If Me.ActiveControl IsNot Nothing AndAlso TypeOf Me.ActiveControl Is RichTextBox Then
@@ -271,6 +277,10 @@ Partial Public Class Form1
         gAttributes.SetColorMatrix(cMatrix)
         'Draw the Reflection on the Image
         gCanvas.DrawImage(gReflect, rCanvas, 0, 0, Source.Width, Source.Height, GraphicsUnit.Pixel, gAttributes)
+        gCanvas.Dispose()
+        gReflect.Dispose()
+        gSource.Dispose()
+        gAttributes.Dispose()
 
         'Return the Blended DrawImage Bitmap
         Return gReturn
@@ -315,6 +325,7 @@ Partial Public Class Form1
         'this is the shrinking
         gCanvas.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
         gCanvas.DrawImage(Source, rCanvas)
+        gCanvas.Dispose()
         Return gReturn
     End Function
 #End Region
@@ -335,17 +346,17 @@ Partial Public Class Form1
         If i < 1 Then i = 1
 
         Try
-            ' Walks the tabs in order and stops at the first "Untitled n" whose number is not the
-            ' next expected one, so the new name fills the first gap. Example: tabs "Untitled 1",
-            ' "Untitled 2", "Untitled 4" give i = 3. Tabs with other names are skipped.
+            ' Walks the tabs and, at each "Untitled n" whose number is the one expected, takes the
+            ' next number and walks them again from the first tab, so the new name fills the first
+            ' gap in whatever order the tabs stand. Example: tabs "Untitled 2", "Untitled 1",
+            ' "Untitled 4" give i = 3. Tabs with other names are skipped.
             For x = 0 To TabControl1.TabPages.Count - 1
                 Dim docu As String = TabControl1.TabPages(x).Text
                 If docu.Contains("Untitled ") = True Then
                     Dim documented As String = Replace(docu, "Untitled ", "")
-                    If documented <> CStr(i) Then
-                        Exit For
-                    Else
+                    If documented = CStr(i) Then
                         i += 1
+                        x = -1
                     End If
                 End If
             Next
@@ -419,7 +430,7 @@ Partial Public Class Form1
             For x As Integer = 0 To ListView1.Items.Count - 1
                 ListView1.Items(x).SubItems(0).Text = x
             Next
-            TabControl1.TabPages.RemoveAt(i)
+            TabControl1.TabPages(i).Dispose()
             DocNum -= 1
             UndoToolStripMenuItem.Enabled = False
             UndoToolStripMenuItem1.Enabled = False
@@ -442,7 +453,7 @@ Partial Public Class Form1
                 For x As Integer = 0 To ListView1.Items.Count - 1
                     ListView1.Items(x).SubItems(0).Text = x
                 Next
-                TabControl1.TabPages.RemoveAt(i)
+                TabControl1.TabPages(i).Dispose()
                 DocNum -= 1
                 UndoToolStripMenuItem.Enabled = False
                 UndoToolStripMenuItem1.Enabled = False
@@ -507,14 +518,21 @@ Partial Public Class Form1
 
                     ' Any path containing ".txt", in any letter case, is read as plain text.
                     ' Everything else goes to LoadFile, which expects RTF and raises on other
-                    ' content, ending in the last Catch.
-                    If LCase(filepath).Contains(".txt") Then
-                        Dim TXTread As StreamReader = New StreamReader(filepath)
-                        rtb.Text = TXTread.ReadToEnd
-                        TXTread.Close()
-                    Else
-                        rtb.LoadFile(filepath)
-                    End If
+                    ' content. A file that can't be read takes its tab away again before the
+                    ' message, so every tab keeps its ListView1 row.
+                    Try
+                        If LCase(filepath).Contains(".txt") Then
+                            Dim TXTread As StreamReader = New StreamReader(filepath)
+                            rtb.Text = TXTread.ReadToEnd
+                            TXTread.Close()
+                        Else
+                            rtb.LoadFile(filepath)
+                        End If
+                    Catch
+                        TabControl1.TabPages(DocNum - 1).Dispose()
+                        DocNum -= 1
+                        Throw
+                    End Try
 
                     ' The row is added after the text loads, flagged "0" and carrying the path, so
                     ' Save can write straight back to that file.
@@ -572,9 +590,9 @@ Partial Public Class Form1
                     Exit Sub
                 Else
                     Using writer As New StreamWriter(doc)
-                        ' The extension test is case-sensitive, so "notes.RTF" is written as plain
-                        ' text. StreamWriter overwrites the existing file and writes UTF-8.
-                        If Microsoft.VisualBasic.Right(doc, 3) = "rtf" Then
+                        ' The extension test ignores letter case, so "notes.RTF" is written as RTF.
+                        ' StreamWriter overwrites the existing file and writes UTF-8.
+                        If LCase(Microsoft.VisualBasic.Right(doc, 3)) = "rtf" Then
                             writer.Write(MRTB.Rtf)
                         Else
                             writer.Write(MRTB.Text)
@@ -624,19 +642,19 @@ Partial Public Class Form1
         If (SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
             Dim FileLoc As String = SFD.FileName()
             Dim MRTB As RichTextBox = CType(TabControl1.SelectedTab.Controls(0), RichTextBox)
-            ' This is the same case-sensitive "rtf" test as in DocSave. Other names, including a
-            ' .txt choice, are saved as plain text by SaveFile.
-            If Microsoft.VisualBasic.Right(FileLoc, 3) = "rtf" Then
-                Using writer As New StreamWriter(FileLoc)
-                    writer.Write(MRTB.Rtf)
-                    writer.Close()
-                End Using
-            Else
-                MRTB.SaveFile(FileLoc, System.Windows.Forms.RichTextBoxStreamType.PlainText)
-            End If
-
-
+            ' This is the same "rtf" test as in DocSave, in any letter case. Other names, including
+            ' a .txt choice, are saved as plain text by SaveFile. A file that can't be written
+            ' ends in the message below, and the row keeps its old path.
             Try
+                If LCase(Microsoft.VisualBasic.Right(FileLoc, 3)) = "rtf" Then
+                    Using writer As New StreamWriter(FileLoc)
+                        writer.Write(MRTB.Rtf)
+                        writer.Close()
+                    End Using
+                Else
+                    MRTB.SaveFile(FileLoc, System.Windows.Forms.RichTextBoxStreamType.PlainText)
+                End If
+
                 Dim tIndex = TabControl1.SelectedIndex
                 ' Pointing the row at the new path with flag "0" means later Save clicks write to
                 ' this file.

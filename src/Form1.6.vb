@@ -247,7 +247,7 @@ Partial Public Class Form1
                 style = myTxt.SelectionFont.Style + FontStyle.Bold
 
             Else
-                style = myTxt.SelectionFont.Style - FontStyle.Bold
+                style = myTxt.SelectionFont.Style And Not FontStyle.Bold
             End If
         End If
 
@@ -257,7 +257,7 @@ Partial Public Class Form1
                 style = myTxt.SelectionFont.Style + FontStyle.Italic
 
             Else
-                style = myTxt.SelectionFont.Style - FontStyle.Italic
+                style = myTxt.SelectionFont.Style And Not FontStyle.Italic
             End If
 
         End If
@@ -266,7 +266,7 @@ Partial Public Class Form1
             If Underlined And Not (myTxt.SelectionFont.Underline) Then
                 style = myTxt.SelectionFont.Style + FontStyle.Underline
             Else
-                style = myTxt.SelectionFont.Style - FontStyle.Underline
+                style = myTxt.SelectionFont.Style And Not FontStyle.Underline
             End If
         End If
         myTxt.SelectionFont = New Font(fnt, tSize1, style)

@@ -97,8 +97,8 @@ Public Class Form2
     Private Sub Timer0_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer0.Tick
 
         If TypeOf (Me.ActiveControl) Is TextBox Then
-            ' Copy and Cut need more than one selected character.
-            If DirectCast(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            ' Copy and Cut need at least one selected character.
+            If DirectCast(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 If DirectCast(Me.ActiveControl, TextBox).ReadOnly = False Then
@@ -135,7 +135,7 @@ Public Class Form2
             End If
 
         ElseIf TypeOf (Me.ActiveControl) Is RichTextBox Then
-            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True
@@ -321,7 +321,9 @@ Public Class Form2
 
     ''' <summary>
     ''' Replaces the match at the stored index in a fresh match list, and the index is not advanced.
-    ''' Edits are made through SelectedText on the editor's RichTextBox.
+    ''' Find next leaves the index one past the match it highlights, so while that match is still
+    ''' highlighted the index steps back onto it first. Edits are made through SelectedText on the
+    ''' editor's RichTextBox.
     ''' </summary>
     Private Sub ReplaceButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReplaceButton1.Click
 
@@ -337,6 +339,8 @@ Public Class Form2
             mT2 = rEx2.Matches(sText2.Text)
 
             If mT2.Count >= 1 Then
+                Dim shown As Integer = CType(CountBox1.Text, Integer) - 1
+                If shown >= 0 AndAlso shown < mT2.Count AndAlso sText2.SelectionStart = mT2.Item(shown).Index Then CountBox1.Text = shown
                 If CType(CountBox1.Text, Integer) <= (mT2.Count - 1) Then 'found matches not over bondary
                     sText2.Select(mT2.Item(CType(CountBox1.Text, Integer)).Index, mT2.Item(CType(CountBox1.Text, Integer)).Length)
                     sText2.SelectedText = ReplaceBox1.Text
@@ -381,8 +385,9 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' The number of ReplaceAll calls is fixed by this first scan. CountBox1 is cleared first, so each
-    ''' call replaces the first match left, whatever Find next had moved it to.
+    ''' The number of ReplaceAll calls is fixed by this first scan. CountBox1 counts down from its
+    ''' last match, so each call replaces one match of that scan, the last first, whatever Find next
+    ''' had moved it to, and a replacement that matches again is not rewritten.
     ''' </summary>
     Private Sub ReplaceButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReplaceButton2.Click
         Try
@@ -394,8 +399,8 @@ Public Class Form2
                                    Else rEx2 = New Regex(FindBox1.Text, RegexOptions.IgnoreCase)
             mT2 = rEx2.Matches(sText2.Text)
             If mT2.Count >= 1 Then
-                CountBox1.Text = ""
                 For cv As Integer = 0 To (mT2.Count - 1)
+                    CountBox1.Text = mT2.Count - 1 - cv
                     Call ReplaceAll()
                 Next
                 ' The reported number is the match count from that first scan. Example: 3 matches
@@ -413,15 +418,17 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Polled by ValidT1. An empty pattern disables Find next and Replace.
+    ''' Polled by ValidT1. An empty pattern disables Find next, Replace and Replace all.
     ''' </summary>
     Private Sub Valid_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValidT1.Tick
         If FindBox1.Text = "" Then
             FindButton1.Enabled = False
             ReplaceButton1.Enabled = False
+            ReplaceButton2.Enabled = False
         Else
             FindButton1.Enabled = True
             ReplaceButton1.Enabled = True
+            ReplaceButton2.Enabled = True
         End If
 
     End Sub

@@ -88,7 +88,7 @@ Public Class Form3
     ''' </summary>
     Private Sub Timer0_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer0.Tick
         If TypeOf Me.ActiveControl Is TextBox Then
-            If CType(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 Me.CopyToolStripMenuItem.Enabled = True
                 Me.CopyToolStripMenuItem1.Enabled = True
                 If CType(Me.ActiveControl, TextBox).ReadOnly = False Then
@@ -124,7 +124,7 @@ Public Class Form3
                 Me.SelectAllToolStripMenuItem1.Enabled = False
             End If
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
-            If CType(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 Me.CopyToolStripMenuItem.Enabled = True
                 Me.CopyToolStripMenuItem1.Enabled = True
                 Me.CutToolStripMenuItem.Enabled = True

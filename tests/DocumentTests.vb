@@ -91,6 +91,7 @@ Public Class DocumentTests
                    Ui.Answer(DialogResult.OK)
                    f.OpenToolStripButton.PerformClick()
                    Assert.Equal("TextZilla cannot locate the selected file.", Ui.Messages.Last())
+                   Assert.Equal(1, f.TabControl1.TabPages.Count)
                End Sub)
     End Sub
 
@@ -108,7 +109,7 @@ Public Class DocumentTests
                    Assert.Equal("after", File.ReadAllText(txt))
                    Assert.Equal({"0", txt}, Row(f, 0))
                    Assert.Equal(Color.SkyBlue, f.ToolStripStatusLabel1.ForeColor)
-                   Dim rtf As String = Ui.TempFile("save.rtf")
+                   Dim rtf As String = Ui.TempFile("save.RTF")
                    box.SaveFile(rtf)
                    Ui.AnswerFile(rtf)
                    f.OpenToolStripMenuItem1.PerformClick()
@@ -148,7 +149,7 @@ Public Class DocumentTests
                    Ui.AnswerFile(txt)
                    f.SaveAsToolStripMenuItem.PerformClick()
                    Assert.Equal("first", File.ReadAllText(txt).TrimEnd())
-                   Dim rtf As String = Ui.TempFile("saveas.rtf")
+                   Dim rtf As String = Ui.TempFile("saveas.RTF")
                    Ui.AnswerFile(rtf)
                    f.SaveAsToolStripMenuItem.PerformClick()
                    Assert.StartsWith("{\rtf", File.ReadAllText(rtf))
@@ -201,7 +202,9 @@ Public Class DocumentTests
                    Ui.Answer(DialogResult.No)
                    Fire(f, "Form1_FormClosing", f, closing)
                    Assert.True(closing.Cancel)
-                   Assert.Single(Ui.Messages)
+                   Ui.Answer(DialogResult.No)
+                   Click(f.ExitToolStripMenuItem)
+                   Assert.Equal(2, Ui.Messages.Count)
                End Sub)
     End Sub
 

@@ -40,7 +40,7 @@ Public Class FindReplaceTests
     End Sub
 
     <Fact>
-    Sub Replace_ReplacesTheMatchAndReplaceAllAfterFindNextReplacesEveryMatch()
+    Sub Replace_ReplacesTheHighlightedMatchAndReplaceAllEveryMatchOnce()
         Ui.Run(Sub()
                    Dim f As Form1 = Ui.Start()
                    Dim box As RichTextBox = OpenFind(f, "cat Cat cat dog cat")
@@ -51,9 +51,18 @@ Public Class FindReplaceTests
                    Assert.Equal("bird Cat cat dog cat", box.Text)
                    FindNext()
                    FindNext()
+                   Form2.ReplaceButton1.PerformClick()
+                   Assert.Equal("bird Cat bird dog cat", box.Text)
+                   FindNext()
+                   Assert.Equal(18, box.SelectionStart)
+                   Form2.ReplaceBox1.Text = "cats"
                    Form2.ReplaceButton2.PerformClick()
-                   Assert.Equal("bird bird bird dog bird", box.Text)
-                   Assert.Equal("3 matches replaced", Form2.ToolStripStatusLabel3.Text)
+                   Assert.Equal("bird cats bird dog cats", box.Text)
+                   Assert.Equal("2 matches replaced", Form2.ToolStripStatusLabel3.Text)
+                   Form2.FindBox1.Text = ""
+                   Fire(Form2, "Valid_Tick")
+                   Form2.ReplaceButton2.PerformClick()
+                   Assert.Equal("bird cats bird dog cats", box.Text)
                End Sub)
     End Sub
 

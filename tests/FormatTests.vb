@@ -244,6 +244,9 @@ Public Class FormatTests
                    Assert.Equal(FontStyle.Underline, box.SelectionFont.Style)
                    f.ModifyFontStyle(Plain:=True)
                    Assert.Equal(FontStyle.Regular, box.SelectionFont.Style)
+                   f.ModifyFontStyle(Italics:=True)
+                   f.ModifyFontStyle(Bold:=False)
+                   Assert.Equal(FontStyle.Italic, box.SelectionFont.Style)
                End Sub)
     End Sub
 
