@@ -9,8 +9,7 @@ Public Class Form2
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Find window open
         QuitToolStripMenuItem.Enabled = False
-        Dim UndoTypeT As String = "Find/Replace text..."
-        If UndoTypeT = "" Then Me.Text = Form1.AppTitle Else Me.Text = UndoTypeT
+        Me.Text = "Find/Replace text..."
         ' Marks this window as open in Form1. FormClosed sets it back to "0".
         Form1.Form2Box1.Text = "1"
     End Sub

@@ -1,12 +1,7 @@
 Imports System.IO
 Public Class Form3
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ktytuB1 As String = "Text window"
-        If ktytuB1 = "" Then
-            Me.Text = Form1.AppTitle
-        Else
-            Me.Text = ktytuB1
-        End If
+        Me.Text = "Text window"
         ' "1" tells the main window this form is open; FormClosed writes "0".
         Form1.Form3Box1.Text = "1"
         ' The text box follows the outer window size. 106 pixels leave room for the menu, tool
@@ -174,12 +169,11 @@ Public Class Form3
         If TextBox1.Text <> "" Then
             Me.SaveAsToolStripMenuItem.Enabled = True
             If ListView3.Items(0).SubItems(1).Text = "1" Then
-                Dim ksaserS As String = ListView3.Items(0).SubItems(2).Text.ToString
-                If ksaserS <> "0" Then
+                Dim filePath As String = ListView3.Items(0).SubItems(2).Text
+                If filePath <> "0" Then
                     ' Only the last three characters are compared, case-sensitively, so
                     ' "notes.TXT" leaves Save disabled while Save As stays available.
-                    Dim ksRS As String = Microsoft.VisualBasic.Right(ksaserS, 3)
-                    If ksRS = "txt" Then
+                    If Microsoft.VisualBasic.Right(filePath, 3) = "txt" Then
                         Me.SaveToolStripButton.Enabled = True
                         Me.SaveToolStripMenuItem.Enabled = True
                     Else
@@ -201,8 +195,7 @@ Public Class Form3
         End If
     End Sub
     Function xGetFName2(ByVal f As String) As String
-        Dim nango2X As String = Path.GetFileNameWithoutExtension(f)
-        Return nango2X
+        Return Path.GetFileNameWithoutExtension(f)
     End Function
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
         OpenText()
@@ -211,38 +204,36 @@ Public Class Form3
         OpenText()
     End Sub
     Public Sub OpenText()
-        Dim k1stringZ1A0 As String
-        Dim kBOX1 As New OpenFileDialog
-        With kBOX1
+        Dim openDialog As New OpenFileDialog
+        With openDialog
             .Filter = "Text files (*.txt)|*.txt"
             .Multiselect = True
         End With
-        Dim d1stringZA As String = B02_Read.set002
-        If (Not Directory.Exists(d1stringZA)) Then
-            kBOX1.InitialDirectory = B02_Read.set002
+        Dim openFolder As String = B02_Read.set002
+        If (Not Directory.Exists(openFolder)) Then
+            openDialog.InitialDirectory = B02_Read.set002
         Else
-            kBOX1.InitialDirectory = d1stringZA
+            openDialog.InitialDirectory = openFolder
         End If
-        If kBOX1.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If openDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim newFilePath As String = kBOX1.FileName
-                k1stringZ1A0 = LCase(newFilePath)
+                Dim newFilePath As String = openDialog.FileName
                 ' The test matches ".txt" anywhere in the lowercased path, not only as the
                 ' extension. Only FileName, the first selected file, is loaded.
-                If k1stringZ1A0.Contains(".txt") = True Then
-                    Dim oSR1 As StreamReader = New StreamReader(newFilePath)
+                If LCase(newFilePath).Contains(".txt") Then
+                    Dim reader As StreamReader = New StreamReader(newFilePath)
                     ' Assigning Text raises TextChanged, which marks the document changed and adds
                     ' an undo entry.
-                    TextBox1.Text = oSR1.ReadToEnd
-                    oSR1.Close()
+                    TextBox1.Text = reader.ReadToEnd
+                    reader.Close()
                     ' Save writes back to the opened file, as after Save As.
                     ListView3.Items(0).SubItems(2).Text = newFilePath
                 End If
-            Catch ex2 As FileNotFoundException
+            Catch ex As FileNotFoundException
                 MsgBox(Form1.AppTitle & " cannot locate the selected file.")
-            Catch ex4 As FileLoadException
+            Catch ex As FileLoadException
                 MsgBox(Form1.AppTitle & " cannot load the selected file.")
-            Catch ex1 As Exception
+            Catch ex As Exception
                 MsgBox(Form1.AppTitle & " cannot read the selected file.")
             End Try
         End If
@@ -266,25 +257,24 @@ Public Class Form3
             If ListView3.Items(0).SubItems(1).Text = "1" Then
                 If ListView3.Items(0).SubItems(2).Text <> "" And ListView3.Items(0).SubItems(2).Text <> "0" Then
                     Try
-                        Dim lfSS As String = ListView3.Items(0).SubItems(2).Text.ToString
-                        If File.Exists(lfSS) = False Then
+                        Dim filePath As String = ListView3.Items(0).SubItems(2).Text
+                        If File.Exists(filePath) = False Then
                             MsgBox("An error occured while " & Form1.AppTitle & " tried to access the original file path")
                             Exit Sub
                         Else
-                            Dim kRYT As String = Microsoft.VisualBasic.Right(lfSS, 3)
-                            If kRYT <> "txt" Then
+                            If Microsoft.VisualBasic.Right(filePath, 3) <> "txt" Then
                                 MsgBox("The file does not appear to be a plain text file.")
                                 Exit Sub
                             End If
                         End If
                         ' StreamWriter(path) truncates the file and writes UTF-8.
-                        Using sSW As StreamWriter = New StreamWriter(lfSS)
-                            sSW.Write(TextBox1.Text)
-                            sSW.Close()
+                        Using writer As StreamWriter = New StreamWriter(filePath)
+                            writer.Write(TextBox1.Text)
+                            writer.Close()
                             ' Clearing the flag and storing the path is what lets MenuItems1_Tick
                             ' enable Save on the next change.
                             ListView3.Items(0).SubItems(1).Text = "0"
-                            ListView3.Items(0).SubItems(2).Text = lfSS
+                            ListView3.Items(0).SubItems(2).Text = filePath
                             ToolStripStatusLabel1.Visible = True
                             ToolStripStatusLabel1.ForeColor = Color.SkyBlue
                             ' SaveT1 is one-shot: its tick greys the label after 5000 ms and then
@@ -300,24 +290,24 @@ Public Class Form3
         End If
     End Sub
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-        Dim sDox As String = B02_Read.set003
-        If (Not Directory.Exists(sDox)) Then
+        Dim saveFolder As String = B02_Read.set003
+        If (Not Directory.Exists(saveFolder)) Then
             ' Falls back to the user's application data folder when the configured folder is
             ' missing.
-            sDox = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData))
+            saveFolder = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData))
         End If
-        Dim sFldlg1 As New SaveFileDialog
-        sFldlg1.Filter = "Text file|*.txt"
-        sFldlg1.InitialDirectory = sDox
-        sFldlg1.Title = "Saving a document..."
-        If sFldlg1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim lfSS As String = sFldlg1.FileName
+        Dim saveDialog As New SaveFileDialog
+        saveDialog.Filter = "Text file|*.txt"
+        saveDialog.InitialDirectory = saveFolder
+        saveDialog.Title = "Saving a document..."
+        If saveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim filePath As String = saveDialog.FileName
             Try
-                Using sSW As StreamWriter = New StreamWriter(lfSS)
-                    sSW.Write(TextBox1.Text)
-                    sSW.Close()
+                Using writer As StreamWriter = New StreamWriter(filePath)
+                    writer.Write(TextBox1.Text)
+                    writer.Close()
                     ListView3.Items(0).SubItems(1).Text = "0"
-                    ListView3.Items(0).SubItems(2).Text = lfSS
+                    ListView3.Items(0).SubItems(2).Text = filePath
                     ToolStripStatusLabel1.Visible = True
                     ToolStripStatusLabel1.ForeColor = Color.SkyBlue
                     SaveT1.Enabled = True
@@ -350,7 +340,7 @@ Public Class Form3
                 cLast1 += 1
             End While
             ToolStripStatusLabel2.Text = "L:" & cLast1 & "/" & TextBox1.Lines.Length & Space(5)
-        Catch uuM1 As Exception
+        Catch ex As Exception
         Finally
         End Try
     End Sub
@@ -421,37 +411,37 @@ Public Class Form3
     ''' even if history exists.
     ''' </summary>
     Private Sub TUndoT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TUndoT1.Tick
-        Dim kdyvvv1 As Integer
+        Dim EnableRedoCount As Integer
         Try
-            Dim ksfs1 As Integer = 0
+            Dim EnableUndoCount As Integer = 0
             If TextBox1.Focused = True Then
                 If TextBox1.Text <> "" Then
-                    Dim kfsfsi1 As Integer = UndoTableZ1.Count
-                    If kfsfsi1 >= 1 Then
+                    Dim UndoCount As Integer = UndoTableZ1.Count
+                    If UndoCount >= 1 Then
                         UndoToolStripMenuItem.Enabled = True
                         UndoToolStripMenuItem1.Enabled = True
-                        ksfs1 += 1
+                        EnableUndoCount += 1
                     End If
                 End If
             End If
-            If ksfs1 = 0 Then
+            If EnableUndoCount = 0 Then
                 UndoToolStripMenuItem.Enabled = False
                 UndoToolStripMenuItem1.Enabled = False
             End If
-        Catch ixx As Exception
+        Catch ex As Exception
             UndoToolStripMenuItem.Enabled = False
             UndoToolStripMenuItem1.Enabled = False
         Finally
         End Try
-        kdyvvv1 = 0
+        EnableRedoCount = 0
         If TextBox1.Focused = True Then
             If TextPossitionZ1 < UndoPossitionZ1 Then
                 RedoToolStripMenuItem.Enabled = True
                 RedoToolStripMenuItem1.Enabled = True
-                kdyvvv1 += 1
+                EnableRedoCount += 1
             End If
         End If
-        If kdyvvv1 = 0 Then
+        If EnableRedoCount = 0 Then
             RedoToolStripMenuItem.Enabled = False
             RedoToolStripMenuItem1.Enabled = False
         End If
