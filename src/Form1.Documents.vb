@@ -342,8 +342,7 @@ Partial Public Class Form1
     End Sub
 
     Sub DocNew()
-        Dim i As Integer
-        If i < 1 Then i = 1
+        Dim i As Integer = 1
 
         Try
             ' Walks the tabs and, at each "Untitled n" whose number is the one expected, takes the
@@ -353,8 +352,8 @@ Partial Public Class Form1
             For x = 0 To TabControl1.TabPages.Count - 1
                 Dim docu As String = TabControl1.TabPages(x).Text
                 If docu.Contains("Untitled ") = True Then
-                    Dim documented As String = Replace(docu, "Untitled ", "")
-                    If documented = CStr(i) Then
+                    Dim number As String = Replace(docu, "Untitled ", "")
+                    If number = CStr(i) Then
                         i += 1
                         x = -1
                     End If
@@ -560,8 +559,7 @@ Partial Public Class Form1
     ''' The tab caption is the bare file name; for example, "C:\docs\notes.txt" gives "notes".
     ''' </summary>
     Function xGetFName2(ByVal f As String) As String
-        Dim doc As String = IO.Path.GetFileNameWithoutExtension(f)
-        Return doc
+        Return IO.Path.GetFileNameWithoutExtension(f)
     End Function
 #End Region
 

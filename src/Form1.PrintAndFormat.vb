@@ -337,7 +337,7 @@ Partial Public Class Form1
                 If IsInteger(x) Then
                     Dim y As Integer = CInt(x)
                     If y >= 1 Then
-                        tSize1 = CInt(x)
+                        tSize1 = y
                         TSizeBox1.Text = x
                         Dim fnt As String
                         If FontToolStripCombo1.Text = "" Then

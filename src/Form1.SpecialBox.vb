@@ -8,8 +8,7 @@ Partial Public Class Form1
         Try
             ' Selection changes add nothing while Start1 is False.
             If Start1 Then
-                Dim i1 As New Integer
-                i1 = ASCIIStripComboBox1.SelectedIndex
+                Dim i1 As Integer = ASCIIStripComboBox1.SelectedIndex
                 ' Index 0 adds a single space instead of reading ListBoxC1.
                 If i1 = 0 Then
                     SpecialCombo1.Items.Add(Space(1))
@@ -30,8 +29,7 @@ Partial Public Class Form1
     Private Sub HTMLStripComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles HTMLStripComboBox1.SelectedIndexChanged
         Try
             If Start2 Then
-                Dim h1 As New Integer
-                h1 = HTMLStripComboBox1.SelectedIndex
+                Dim h1 As Integer = HTMLStripComboBox1.SelectedIndex
                 ' The chosen index is used directly in ListBoxH1, so both lists must stay aligned
                 ' entry for entry.
                 SpecialCombo1.Items.Add(ListBoxH1.Items.Item(h1))
@@ -52,10 +50,9 @@ Partial Public Class Form1
 
     Private Sub DelButton1_Click(sender As Object, e As EventArgs) Handles DelButton1.Click
         Try
-            Dim z As Integer
-            z = SpecialCombo1.SelectedIndex
-            ' With nothing chosen, z is -1 and RemoveAt throws, which ends in the message box.
-            SpecialCombo1.Items.RemoveAt(z)
+            ' With nothing chosen, SelectedIndex is -1 and RemoveAt throws, which ends in the message
+            ' box.
+            SpecialCombo1.Items.RemoveAt(SpecialCombo1.SelectedIndex)
             SpecialCombo1.Text = ""
         Catch ex As Exception
             MsgBox("An error has occured: " + ex.Message)
@@ -63,15 +60,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AddSpecialToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddSpecialToolStripMenuItem.Click
-        Dim rtbaddspecial = TryCast(Me.ActiveControl, RichTextBox)
         Try
             ' The first control of the selected tab must be a RichTextBox; otherwise the cast
             ' throws and the error is shown in a message box.
             Dim textBox As RichTextBox = DirectCast(Me.TabControl1.SelectedTab.Controls.Item(0), RichTextBox)
-            Dim strSelText As String
-            strSelText = textBox.SelectedText
             ' An empty selection adds an empty string.
-            SpecialCombo1.Items.Add(strSelText)
+            SpecialCombo1.Items.Add(textBox.SelectedText)
             SpecialCombo1.SelectedIndex = SpecialCombo1.Items.Count - 1
         Catch ex As Exception
             MsgBox("An error has occured: " + ex.Message)

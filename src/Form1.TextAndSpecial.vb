@@ -428,18 +428,15 @@ Partial Public Class Form1
     ''' Channel values are bytes, so these return decimal strings from "0" to "255".
     ''' </summary>
     Private Function GetRGBr(ByVal myColor As Color) As String
-        Dim iREDc As String = myColor.R.ToString
-        GetRGBr = iREDc
+        GetRGBr = myColor.R.ToString
     End Function
 
     Private Function GetRGBg(ByVal myColor As Color) As String
-        Dim iREDc As String = myColor.G.ToString
-        GetRGBg = iREDc
+        GetRGBg = myColor.G.ToString
     End Function
 
     Private Function GetRGBb(ByVal myColor As Color) As String
-        Dim iREDc As String = myColor.B.ToString
-        GetRGBb = iREDc
+        GetRGBb = myColor.B.ToString
     End Function
 
     ''' <summary>
@@ -447,18 +444,15 @@ Partial Public Class Form1
     ''' They therefore differ from the S and V that xGetHSV returns.
     ''' </summary>
     Private Function GetHSBh(ByVal myColor As Color) As String
-        Dim iREDc As String = myColor.GetHue.ToString
-        GetHSBh = iREDc
+        GetHSBh = myColor.GetHue.ToString
     End Function
 
     Private Function GetHSBs(ByVal myColor As Color) As String
-        Dim iREDc As String = myColor.GetSaturation.ToString
-        GetHSBs = iREDc
+        GetHSBs = myColor.GetSaturation.ToString
     End Function
 
     Private Function GetHSBb(ByVal myColor As Color) As String
-        Dim iREDc As String = myColor.GetBrightness.ToString
-        GetHSBb = iREDc
+        GetHSBb = myColor.GetBrightness.ToString
     End Function
 
     ''' <summary>
@@ -468,9 +462,9 @@ Partial Public Class Form1
     ''' formula.
     ''' </summary>
     Private Function xGetHSV(ByVal myColor As Color) As Double()
-        Dim red As Integer = myColor.R.ToString
-        Dim green As Integer = myColor.G.ToString
-        Dim blue As Integer = myColor.B.ToString
+        Dim red As Integer = myColor.R
+        Dim green As Integer = myColor.G
+        Dim blue As Integer = myColor.B
         Dim colorsList As New List(Of Integer)
         colorsList.Add(red)
         colorsList.Add(green)
@@ -524,8 +518,7 @@ Partial Public Class Form1
             ' When set007 is "1" the code is prefixed with "#"; otherwise the six digits are added
             ' bare.
             If set007 = "1" Then
-                Dim cARGB As Int32
-                cARGB = System.Convert.ToInt32(tColor.ToArgb())
+                Dim cARGB As Int32 = tColor.ToArgb()
                 ' ToArgb packs alpha into the top byte, and Hex prints a negative Int32 as eight
                 ' digits, so the rightmost six are RRGGBB. Example: opaque red is &HFFFF0000, Hex
                 ' gives "FFFF0000" and the result is "FF0000".
@@ -539,8 +532,7 @@ Partial Public Class Form1
                 SpecialCombo1.Items.Add("#" & htmColor)
                 SpecialCombo1.SelectedIndex = (SpecialCombo1.Items.Count - 1)
             Else
-                Dim cARGB As Int32
-                cARGB = System.Convert.ToInt32(tColor.ToArgb())
+                Dim cARGB As Int32 = tColor.ToArgb()
                 htmColor = Microsoft.VisualBasic.Right(Hex(cARGB), 6)
                 If Len(htmColor) < 6 Then
                     MsgBox("An error has occured: The text selection may contain more than 1 color.")
@@ -577,17 +569,16 @@ Partial Public Class Form1
         Try
             Dim rich As RichTextBox = CType(TabControl1.SelectedTab.Controls(0), RichTextBox)
             Dim tColor As System.Drawing.Color = rich.SelectionColor
-            Dim aDoble As Double()
-            aDoble = xGetHSV(tColor)
+            Dim hsv As Double() = xGetHSV(tColor)
             ' "0.00" formats with the current culture's decimal separator. When set009 is "1" the
             ' three values are wrapped in parentheses.
             If set009 = "1" Then
-                SpecialCombo1.Items.Add("(" & aDoble(0).ToString("0.00") & ", " & _
-                aDoble(1).ToString("0.00") & ", " & aDoble(2).ToString("0.00") & ")")
+                SpecialCombo1.Items.Add("(" & hsv(0).ToString("0.00") & ", " & _
+                hsv(1).ToString("0.00") & ", " & hsv(2).ToString("0.00") & ")")
                 SpecialCombo1.SelectedIndex = (SpecialCombo1.Items.Count - 1)
             Else
-                SpecialCombo1.Items.Add(aDoble(0).ToString("0.00") & ", " & _
-                aDoble(1).ToString("0.00") & ", " & aDoble(2).ToString("0.00"))
+                SpecialCombo1.Items.Add(hsv(0).ToString("0.00") & ", " & _
+                hsv(1).ToString("0.00") & ", " & hsv(2).ToString("0.00"))
                 SpecialCombo1.SelectedIndex = (SpecialCombo1.Items.Count - 1)
             End If
         Catch ex As Exception

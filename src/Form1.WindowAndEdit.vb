@@ -124,22 +124,18 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim xform As Integer
-        xform = TabControl1.TabPages.Count
         ' The prompt appears only when at least one tab exists and at least one ListView1 row is
         ' marked changed.
-        If xform >= 1 Then
-            Dim SetSave0 As String
-            Dim SetSave1 As Integer = 0
+        If TabControl1.TabPages.Count >= 1 Then
+            Dim ChangedCount As Integer = 0
             For iCount = 0 To ListView1.Items.Count - 1
                 ' The second column of a ListView1 row holds "1" for a changed document. Every row
                 ' needs at least two subitems, or this throws.
-                SetSave0 = ListView1.Items(iCount).SubItems(1).Text
-                If SetSave0 = "1" Then
-                    SetSave1 = SetSave1 + 1
+                If ListView1.Items(iCount).SubItems(1).Text = "1" Then
+                    ChangedCount = ChangedCount + 1
                 End If
             Next
-            If SetSave1 >= 1 Then
+            If ChangedCount >= 1 Then
                 Dim MyAnswer As MsgBoxResult
                 MyAnswer = MsgBox("There is one or more document tabs with some changes being made.  Close all document tabs and quit the application?", MsgBoxStyle.YesNo)
                 ' Answering No cancels the close, so the window and all tabs stay open.
@@ -162,7 +158,7 @@ Partial Public Class Form1
             ' loading.
             xmlDoc.XmlResolver = Nothing
             ' The whole settings file is loaded and saved again at the end of every resize.
-            xmlDoc.Load((settingsxml0))
+            xmlDoc.Load(settingsxml0)
             ' If either node is missing, InnerText throws NullReferenceException. The general
             ' Catch swallows it and nothing is saved.
             Dim WinWidth As XmlNode = xmlDoc.SelectSingleNode("Data/WinWidth")
@@ -182,7 +178,7 @@ Partial Public Class Form1
         Try
             xmlDoc.XmlResolver = Nothing
             ' Move fires many times while dragging, and each event rewrites the settings file.
-            xmlDoc.Load((settingsxml0))
+            xmlDoc.Load(settingsxml0)
             Dim WinLeft As XmlNode = xmlDoc.SelectSingleNode("Data/WinLeft")
             Dim WinTop As XmlNode = xmlDoc.SelectSingleNode("Data/WinTop")
             ' A negative position is saved as Left 360 and Top 240 (768 * 0.3125). The window
@@ -289,7 +285,7 @@ Partial Public Class Form1
             ' Preferences window is not shown.
             Dim xmlDoc As New XmlDocument
             xmlDoc.XmlResolver = Nothing
-            xmlDoc.Load((settingsxml0))
+            xmlDoc.Load(settingsxml0)
             Preferences1.Show()
             ' Empty position boxes centre Preferences horizontally over this form and align their
             ' tops. For example, with this form at Left 100 and 800 wide and Preferences 400 wide,
@@ -484,8 +480,7 @@ Partial Public Class Form1
                     PasteToolStripMenuItem.Enabled = False
                     PasteToolStripMenuItem1.Enabled = False
                 End If
-                Dim PX As Integer = fixedbox.TextLength
-                If PX >= 1 Then
+                If fixedbox.TextLength >= 1 Then
                     SelectAllToolStripMenuItem.Enabled = True
                     SelectAllToolStripMenuItem1.Enabled = True
                 Else
@@ -521,19 +516,17 @@ Partial Public Class Form1
                     PasteToolStripMenuItem.Enabled = False
                     PasteToolStripMenuItem1.Enabled = False
                 End If
-                Dim PX As Integer = rtb.TextLength
-                If PX >= 1 Then
+                If rtb.TextLength >= 1 Then
                     SelectAllToolStripMenuItem.Enabled = True
                     SelectAllToolStripMenuItem1.Enabled = True
                 Else
                     SelectAllToolStripMenuItem.Enabled = False
                     SelectAllToolStripMenuItem1.Enabled = False
                 End If
-                Dim xform0 As Integer
-                xform0 = TabControl1.TabPages.Count
+                Dim TabCount As Integer = TabControl1.TabPages.Count
                 ' With no tabs open, Undo and Redo stay disabled whatever the focused RichTextBox
                 ' reports.
-                If xform0 >= 1 Then
+                If TabCount >= 1 Then
                     If rtb.CanUndo() = True Then
                         UndoToolStripMenuItem.Enabled = True
                         UndoToolStripMenuItem1.Enabled = True
@@ -545,7 +538,7 @@ Partial Public Class Form1
                     UndoToolStripMenuItem.Enabled = False
                     UndoToolStripMenuItem1.Enabled = False
                 End If
-                If xform0 >= 1 Then
+                If TabCount >= 1 Then
                     If rtb.CanRedo = True Then
                         RedoToolStripMenuItem.Enabled = True
                         RedoToolStripMenuItem1.Enabled = True
