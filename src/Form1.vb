@@ -65,8 +65,7 @@ Partial Public Class Form1
     Friend WithEvents AddSpecialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
-    ''' Every name in this one Dim list is typed String by the trailing As clause, so a name added
-    ''' here also becomes a String. All of them stay Nothing until code assigns them.
+    ''' Path of the settings file. It stays Nothing until B01_Settings.CreateSettings assigns it.
     ''' </summary>
     Public settingsxml0 As String
     ''' <summary>
